@@ -7,6 +7,447 @@
 ' the caller's value goes out in the request and is replaced by whatever the reply holds.
 Namespace RS_ProcessingService
     
+    ''' <summary>
+    ''' Typed DataSet for the rows of sp_AccountbyFundProcess, which GetAccountByFundProcess returns
+    ''' as its one table.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Partial Public Class dsAccount
+        Inherits System.Data.DataSet
+        
+        ''' <summary>
+        ''' Its constructor sets the table name and columns, so the XmlSerializer can create it
+        ''' empty and read a reply's rows into it.
+        ''' </summary>
+        Partial Public Class sp_AccountbyFundProcessDataTable
+            Inherits System.Data.DataTable
+            
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "sp_AccountbyFundProcess"
+                Me.Columns.Add("FundCode", GetType(String))
+                Me.Columns.Add("AccountCode", GetType(String))
+                Me.Columns.Add("AgentCode", GetType(String))
+                Me.Columns.Add("ValDate", GetType(Date))
+                Me.Columns.Add("RollCost", GetType(Integer))
+            End Sub
+        End Class
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="ImportUnitPrices", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class ImportUnitPricesRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public v_dtStartDate As Date
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="ImportUnitPricesResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class ImportUnitPricesResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GenerateIncomeDistribution", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class GenerateIncomeDistributionRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sEventID As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMsg As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sScr As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GenerateIncomeDistributionResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class GenerateIncomeDistributionResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="ReverseUnitTrn", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class ReverseUnitTrnRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sTrnID As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)>  _
+        Public v_dtRevDate As Date
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="ReverseUnitTrnResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class ReverseUnitTrnResponse
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="AccountByFundProcess", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class AccountByFundProcessRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public v_dtValDate As Date
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sFund As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sAccount As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=3),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sAgent As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=4)>  _
+        Public v_iRollCost As Integer
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="AccountByFundProcessResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class AccountByFundProcessResponse
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="AgentAccountProcess", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class AgentAccountProcessRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public v_dtValDate As Date
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sAgent As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="AgentAccountProcessResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class AgentAccountProcessResponse
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="UnitOrderProcessing", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class UnitOrderProcessingRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public v_dtValueDate As Date
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sFundCode As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sWarningMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="UnitOrderProcessingResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class UnitOrderProcessingResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sWarningMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="MonthEndRecalc", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class MonthEndRecalcRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public v_dtStartDate As Date
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sFund As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sAccount As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=3),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sAgent As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=4),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMsg As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=5)>  _
+        Public v_bAgentAcc As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=6)>  _
+        Public v_bAgentOvr As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=7)>  _
+        Public v_bAgentAUM As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=8)>  _
+        Public v_bAgentTrailer As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=9)>  _
+        Public v_bAgentPmt As Boolean
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="MonthEndRecalcResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class MonthEndRecalcResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SODEODProcess", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class SODEODProcessRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sRootID As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sScriptID As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2)>  _
+        Public v_bMonthEndFlag As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=3),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sWarningMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="SODEODProcessResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class SODEODProcessResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sWarningMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="FundSwitchProcess", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class FundSwitchProcessRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sErrMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="FundSwitchProcessResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class FundSwitchProcessResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public FundSwitchProcessResult As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sErrMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="UnitTransferProcess", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class UnitTransferProcessRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sErrMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="UnitTransferProcessResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class UnitTransferProcessResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public UnitTransferProcessResult As Boolean
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sErrMsg As String
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAccountByFundProcess", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class GetAccountByFundProcessRequest
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sFundCode As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sAccountCode As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2),  _
+         System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sAgentCode As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=3)>  _
+        Public v_dtDate As Date
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
+    <System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
+     System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAccountByFundProcessResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+    Public Class GetAccountByFundProcessResponse
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public GetAccountByFundProcessResult As URServiceRef.RS_ProcessingService.dsAccount.sp_AccountbyFundProcessDataTable
+        
+        Public Sub New()
+            MyBase.New
+        End Sub
+    End Class
+    
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
